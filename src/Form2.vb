@@ -158,7 +158,7 @@ Partial Public Class Form2
     Friend WithEvents Button51 As Button
 
     Public loadedSave As Object
-    Public players As Dictionary(Of Integer, String)
+    Public players As New Dictionary(Of Integer, String)
     Public parsejson As JObject
     Public updatejson As JObject
     Public originaljson As JObject
