@@ -75,7 +75,7 @@ Partial Public Class Form2
                 Dim playerfactionHateValue As String = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Value']")
 
                 Dim playerfactionhateid As Integer = Convert.ToInt32(playerfactionHateTarget)
-                Dim playerfactionHateVid As Double = Convert.ToDouble(playerfactionHateValue)
+                Dim playerfactionHateVid As Double = Convert.ToDouble(playerfactionHateValue, CultureInfo.InvariantCulture)
 
                 Dim targetfaction = players.Item(playerfactionhateid)
                 ' The Double becomes text in the current culture, and BuildNewSave parses it back
@@ -120,17 +120,19 @@ Partial Public Class Form2
         For Each child In parent
             Dim playerid As Integer = Convert.ToInt32(CStr(updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Key']['value']")))
             Dim playername As String = players.Item(playerid)
-            Dim playerMoney = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Money").Text)
-            Dim playerInfluence = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Influence").Text)
-            Dim playerOperations = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Operations").Text)
-            Dim playerBoost = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Boost").Text)
-            Dim playerWater = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Water").Text)
-            Dim playerVolatiles = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Volatiles").Text)
-            Dim playerMetals = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_BaseMetals").Text)
-            Dim playerNobleMetals = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_NobleMetals").Text)
-            Dim playerFissiles = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Fissiles").Text)
-            Dim playerAntimatter = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Antimatter").Text)
-            Dim playerExotics = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Exotics").Text)
+            ' The resource boxes show the save's numbers as the save writes them, with a dot for the
+            ' decimal point, so they are read back in the invariant culture.
+            Dim playerMoney = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Money").Text, CultureInfo.InvariantCulture)
+            Dim playerInfluence = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Influence").Text, CultureInfo.InvariantCulture)
+            Dim playerOperations = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Operations").Text, CultureInfo.InvariantCulture)
+            Dim playerBoost = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Boost").Text, CultureInfo.InvariantCulture)
+            Dim playerWater = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Water").Text, CultureInfo.InvariantCulture)
+            Dim playerVolatiles = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Volatiles").Text, CultureInfo.InvariantCulture)
+            Dim playerMetals = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_BaseMetals").Text, CultureInfo.InvariantCulture)
+            Dim playerNobleMetals = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_NobleMetals").Text, CultureInfo.InvariantCulture)
+            Dim playerFissiles = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Fissiles").Text, CultureInfo.InvariantCulture)
+            Dim playerAntimatter = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Antimatter").Text, CultureInfo.InvariantCulture)
+            Dim playerExotics = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_ResGroupBox").Controls(playername & "_Exotics").Text, CultureInfo.InvariantCulture)
             Dim parent2 As List(Of JToken) = updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']").ToList
             ' Every entry under resources is a JProperty. Names not matched below keep their
             ' existing values.
@@ -172,7 +174,7 @@ Partial Public Class Form2
                 Dim playerfactionHateValue As String = updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Value']")
                 Dim playerfactionHateReplace As JToken = updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Value']")
                 Dim playerfactionhateid As Integer = Convert.ToInt32(playerfactionHateTarget)
-                Dim playerfactionHateVid As Double = Convert.ToDouble(playerfactionHateValue)
+                Dim playerfactionHateVid As Double = Convert.ToDouble(playerfactionHateValue, CultureInfo.InvariantCulture)
                 Dim targetfaction = players.Item(playerfactionhateid)
                 Dim newfactionhateValue As Double = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_HateGroupBox").Controls(playername & "_" & targetfaction & "Hate").Text)
                 ' Replace swaps only the value token, so the entry keeps its Key and its position

@@ -13,16 +13,21 @@ Public Class EditorTests
     Private Shared ReadOnly Boxes As String() = {"Money", "Influence", "Operations", "Boost", "Water", "Volatiles", "BaseMetals", "NobleMetals", "Fissiles", "Antimatter", "Exotics"}
 
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly oldCulture As CultureInfo = CultureInfo.CurrentCulture
 
+    ' The tests run in a culture whose decimal separator is a comma, while the save's numbers are
+    ' written with a dot.
     Public Sub New()
         Directory.CreateDirectory(folder)
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = oldCulture
         Directory.Delete(folder, True)
     End Sub
 
-    ' Faction i has id 10 + i; its resource k is offset + 100 * (i + 1) + k, its hate toward
+    ' Faction i has id 10 + i; its resource k is offset + 100 * (i + 1) + k + 0.25, its hate toward
     ' faction j is offset + 10 * i + j + 0.5. Players are listed in reverse, so that they are
     ' linked to factions by id and not by place.
     Private Function WriteSave(name As String, offset As Integer) As String
@@ -34,7 +39,7 @@ Public Class EditorTests
         For i = 0 To Factions.Length - 1
             Dim resources As New JObject(New JProperty("Research", 3))
             For k = 0 To Keys.Length - 1
-                resources.Add(Keys(k), offset + 100 * (i + 1) + k)
+                resources.Add(Keys(k), offset + 100 * (i + 1) + k + 0.25)
             Next
             Dim hate As New JArray
             For j = 0 To Factions.Length - 1
@@ -88,7 +93,7 @@ Public Class EditorTests
         Dim editor = Open(WriteSave("a.gz", 0))
         For i = 0 To Factions.Length - 1
             For k = 0 To Keys.Length - 1
-                Assert.Equal(CStr(100 * (i + 1) + k), Box(editor, i, Factions(i) & "_" & Boxes(k)).Text)
+                Assert.Equal((100 * (i + 1) + k + 0.25).ToString(CultureInfo.InvariantCulture), Box(editor, i, Factions(i) & "_" & Boxes(k)).Text)
             Next
             For j = 0 To Factions.Length - 1
                 If j <> i Then Assert.Equal(CStr(10 * i + j + 0.5), Box(editor, i, Factions(i) & "_" & Factions(j) & "Hate").Text)
@@ -108,7 +113,7 @@ Public Class EditorTests
         editor.BackupSave.Checked = backup
         Box(editor, 4, "AppeasePlayer_Money").Text = "4242"
         Box(editor, 5, "CooperatePlayer_BaseMetals").Text = "4343"
-        Box(editor, 5, "CooperatePlayer_ResistPlayerHate").Text = "12.75"
+        Box(editor, 5, "CooperatePlayer_ResistPlayerHate").Text = CStr(12.75)
         editor.Button1.PerformClick()
 
         Dim saved = ReadSave(file)
@@ -117,7 +122,8 @@ Public Class EditorTests
         Assert.Equal(4343.0, CDbl(states(5)("Value")("resources")("Metals")))
         Assert.Equal(12.75, CDbl(states(5)("Value")("factionHate")(0)("Value")))
         Assert.Equal(10, CInt(states(5)("Value")("factionHate")(0)("Key")("value")))
-        Assert.Equal(100.0, CDbl(states(0)("Value")("resources")("Money")))
+        Assert.Equal(100.25, CDbl(states(0)("Value")("resources")("Money")))
+        Assert.Equal(1.5, CDbl(states(0)("Value")("factionHate")(0)("Value")))
         Assert.Equal(3, CInt(states(5)("Value")("resources")("Research")))
         Assert.Equal(77, CInt(saved("currentID")))
         Assert.Equal("AlienPlayer", CStr(saved.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIPlayerState'][0].Value.name")))
@@ -148,7 +154,7 @@ Public Class EditorTests
         Assert.True(Global.TerraInvictaSE.My.MyProject.Forms.Form1.Visible)
 
         Dim second = Open(WriteSave("b.gz", 7000))
-        Assert.Equal("7600", Box(second, 5, "CooperatePlayer_Money").Text)
+        Assert.Equal("7600.25", Box(second, 5, "CooperatePlayer_Money").Text)
         second.Close()
     End Sub
 
