@@ -13,7 +13,6 @@ Partial Public Class Form2
         ' This copies only the reference, so originaljson and parsejson are the same JObject and
         ' share every later change.
         originaljson = parsejson
-        Dim factionstates = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState']")
         ' ProcessPlayers must run first. ProcessResources looks up each faction's name in players
         ' to find its controls, and players.Item throws KeyNotFoundException for a faction with no
         ' player.
@@ -39,10 +38,7 @@ Partial Public Class Form2
             Dim playerMoney = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Money']")
             Dim playerInfluence = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Influence']")
             Dim playerOperations = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Operations']")
-            Dim playerResearch = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Research']")
-            Dim playerProjects = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Projects']")
             Dim playerBoost = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Boost']")
-            Dim playerMissionControl = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['MissionControl']")
             Dim playerWater = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Water']")
             Dim playerVolatiles = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Volatiles']")
             Dim playerMetals = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['resources']['Metals']")
@@ -75,12 +71,12 @@ Partial Public Class Form2
                 Dim playerfactionHateValue As String = parsejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Value']")
 
                 Dim playerfactionhateid As Integer = Convert.ToInt32(playerfactionHateTarget)
-                Dim playerfactionHateVid As Double = Convert.ToDouble(playerfactionHateValue, CultureInfo.InvariantCulture)
+                Dim playerfactionHateNumber As Double = Convert.ToDouble(playerfactionHateValue, CultureInfo.InvariantCulture)
 
                 Dim targetfaction = players.Item(playerfactionhateid)
                 ' The Double becomes text in the current culture, and BuildNewSave parses it back
                 ' with the same culture.
-                TabControl1.TabPages(index).Controls(playername & "_HateGroupBox").Controls(playername & "_" & targetfaction & "Hate").Text = playerfactionHateVid
+                TabControl1.TabPages(index).Controls(playername & "_HateGroupBox").Controls(playername & "_" & targetfaction & "Hate").Text = playerfactionHateNumber
                 index2 += 1
             Next
             index += 1
@@ -137,7 +133,6 @@ Partial Public Class Form2
             ' Every entry under resources is a JProperty. Names not matched below keep their
             ' existing values.
             For Each child2 As JProperty In parent2
-                Dim reader = child2.CreateReader
                 Select Case child2.Name
                     Case "Money"
                         ' Assigning a Double converts it to a JValue, so the save stores a number
@@ -171,10 +166,8 @@ Partial Public Class Form2
                 ' Hate entries are read by position, and their text boxes are found by the target
                 ' faction's name, so every target id must also be in players.
                 Dim playerfactionHateTarget As String = updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Key']['value']")
-                Dim playerfactionHateValue As String = updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Value']")
                 Dim playerfactionHateReplace As JToken = updatejson.SelectToken("gamestates['PavonisInteractive.TerraInvicta.TIFactionState'][" & index & "]['Value']['factionHate'][" & index2 & "]['Value']")
                 Dim playerfactionhateid As Integer = Convert.ToInt32(playerfactionHateTarget)
-                Dim playerfactionHateVid As Double = Convert.ToDouble(playerfactionHateValue, CultureInfo.InvariantCulture)
                 Dim targetfaction = players.Item(playerfactionhateid)
                 Dim newfactionhateValue As Double = Convert.ToDouble(TabControl1.TabPages(index).Controls(playername & "_HateGroupBox").Controls(playername & "_" & targetfaction & "Hate").Text)
                 ' Replace swaps only the value token, so the entry keeps its Key and its position
